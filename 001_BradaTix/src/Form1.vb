@@ -5,6 +5,11 @@ Public Class Form1
     ''' </summary>
     Private Sub MainCodeBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MainCodeBindingNavigatorSaveItem.Click
         Me.Validate()
+        ' Mono's Validate and EndEdit read no control, so each binding writes its control's value,
+        ' the Time label's included.
+        For Each binding As Binding In Me.MainCodeBindingSource.CurrencyManager.Bindings
+            binding.WriteValue()
+        Next
         ' Must run before Update, or the row still being edited stays out of the table and is not
         ' saved.
         Me.MainCodeBindingSource.EndEdit()
@@ -20,6 +25,13 @@ Public Class Form1
         ' ClearBeforeFill is set, so this replaces the rows rather than appending duplicates.
         Me.MainCodeTableAdapter.Fill(Me.BradaTixDataSet.MainCode)
 
+    End Sub
+
+    Private Sub MainCodeBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles MainCodeBindingSource.ListChanged
+        ' Mono's BindingSource.AddNew leaves the position where it was: move to the new row.
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then
+            Me.MainCodeBindingSource.Position = e.NewIndex
+        End If
     End Sub
 
     Private Sub Language_CategoryComboBox_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Language_CategoryComboBox.Click

@@ -434,6 +434,8 @@ Public Class BradaTixDataSet
             MyBase.Columns.Add(Me.columnNotes)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnRecord_Number}, true))
             Me.columnRecord_Number.AutoIncrement = true
+            Me.columnRecord_Number.AutoIncrementSeed = -1
+            Me.columnRecord_Number.AutoIncrementStep = -1
             Me.columnRecord_Number.AllowDBNull = false
             Me.columnRecord_Number.ReadOnly = true
             Me.columnRecord_Number.Unique = true

@@ -2,8 +2,12 @@ Public Class Form1
 
     Private Sub MainCodeBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MainCodeBindingNavigatorSaveItem.Click
         ' Validate and EndEdit must run first so an edit still held in a bound control reaches the
-        ' row; otherwise Update does not save it.
+        ' row; otherwise Update does not save it. Mono's Validate and EndEdit read no control, so
+        ' each binding also writes its control's value, the Time label's included.
         Me.Validate()
+        For Each binding As Binding In Me.MainCodeBindingSource.CurrencyManager.Bindings
+            binding.WriteValue()
+        Next
         Me.MainCodeBindingSource.EndEdit()
 
         Me.MainCodeTableAdapter.Update(Me.BradaTixDataSet.MainCode)
@@ -14,6 +18,13 @@ Public Class Form1
         ' ClearBeforeFill is set, so this replaces any rows already in the table.
         Me.MainCodeTableAdapter.Fill(Me.BradaTixDataSet.MainCode)
 
+    End Sub
+
+    Private Sub MainCodeBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles MainCodeBindingSource.ListChanged
+        ' Mono's BindingSource.AddNew leaves the position where it was: move to the new row.
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then
+            Me.MainCodeBindingSource.Position = e.NewIndex
+        End If
     End Sub
 
     Private Sub Language_CategoryComboBox_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Language_CategoryComboBox.Click
