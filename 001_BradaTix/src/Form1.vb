@@ -5,11 +5,6 @@ Public Class Form1
     ''' </summary>
     Private Sub MainCodeBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MainCodeBindingNavigatorSaveItem.Click
         Me.Validate()
-        ' Mono's Validate and EndEdit read no control, so each binding writes its control's value,
-        ' the Time label's included.
-        For Each binding As Binding In Me.MainCodeBindingSource.CurrencyManager.Bindings
-            binding.WriteValue()
-        Next
         ' Must run before Update, or the row still being edited stays out of the table and is not
         ' saved.
         Me.MainCodeBindingSource.EndEdit()
@@ -24,6 +19,11 @@ Public Class Form1
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' ClearBeforeFill is set, so this replaces the rows rather than appending duplicates.
         Me.MainCodeTableAdapter.Fill(Me.BradaTixDataSet.MainCode)
+        ' Mono writes no bound control into the row on a move, Validate or EndEdit, so each control,
+        ' the Time label included, writes its value as it changes.
+        For Each binding As Binding In Me.MainCodeBindingSource.CurrencyManager.Bindings
+            binding.DataSourceUpdateMode = DataSourceUpdateMode.OnPropertyChanged
+        Next
 
     End Sub
 

@@ -68,6 +68,11 @@ Public Class Form1Tests
     End Sub
 
     <Fact()> _
+    Public Sub MoveBeforeSave_KeepsEachSnippetsTimeStampAndNotes()
+        MoveBeforeSave.Check(Start(), Me.database)
+    End Sub
+
+    <Fact()> _
     Public Sub ColoredSyntax_ShowsKeywordsBlueTheCommentGreenAndTheRestBlack()
         Dim form As Global.BradaTix.Form1 = Start()
         form.BindingNavigatorAddNewItem.PerformClick()

@@ -2,12 +2,8 @@ Public Class Form1
 
     Private Sub MainCodeBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MainCodeBindingNavigatorSaveItem.Click
         ' Validate and EndEdit must run first so an edit still held in a bound control reaches the
-        ' row; otherwise Update does not save it. Mono's Validate and EndEdit read no control, so
-        ' each binding also writes its control's value, the Time label's included.
+        ' row; otherwise Update does not save it.
         Me.Validate()
-        For Each binding As Binding In Me.MainCodeBindingSource.CurrencyManager.Bindings
-            binding.WriteValue()
-        Next
         Me.MainCodeBindingSource.EndEdit()
 
         Me.MainCodeTableAdapter.Update(Me.BradaTixDataSet.MainCode)
@@ -17,6 +13,11 @@ Public Class Form1
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' ClearBeforeFill is set, so this replaces any rows already in the table.
         Me.MainCodeTableAdapter.Fill(Me.BradaTixDataSet.MainCode)
+        ' Mono writes no bound control into the row on a move, Validate or EndEdit, so each control,
+        ' the Time label included, writes its value as it changes.
+        For Each binding As Binding In Me.MainCodeBindingSource.CurrencyManager.Bindings
+            binding.DataSourceUpdateMode = DataSourceUpdateMode.OnPropertyChanged
+        Next
 
     End Sub
 

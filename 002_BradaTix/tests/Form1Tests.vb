@@ -79,6 +79,11 @@ Public Class Form1Tests
     End Sub
 
     <Fact()> _
+    Public Sub MoveBeforeSave_KeepsEachSnippetsTimeStampAndNotes()
+        MoveBeforeSave.Check(Me.Start(), Me.database)
+    End Sub
+
+    <Fact()> _
     Public Sub Browse_ListAndNavigatorShowTheChosenSnippet()
         Me.database.Seed("Alpha", "Beta", "Gamma")
         Dim form As Global.BradaTix.Form1 = Me.Start()
