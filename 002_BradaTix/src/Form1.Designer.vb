@@ -406,7 +406,8 @@ Partial Class Form1
         Me.ListBox1.Margin = New System.Windows.Forms.Padding(4)
         Me.ListBox1.Name = "ListBox1"
         Me.ListBox1.Size = New System.Drawing.Size(471, 164)
-        Me.ListBox1.Sorted = True
+        ' A list box with a DataSource may not be sorted: it lists the rows in the binding source's order.
+        Me.ListBox1.Sorted = False
         Me.ListBox1.TabIndex = 11
         '
         'Label1
