@@ -52,7 +52,7 @@ Public Class Form1
 
         ' Blocks until the default frmM1 instance closes.
         My.Forms.frmM1.ShowDialog()
-        Button1.Cursor = Cursors.Default
+        Button1.Cursor = Cursors.Hand
 
     End Sub
 
